@@ -57,6 +57,7 @@ namespace ADODB
         public void Open(object Source, object ActiveConnection, CursorTypeEnum CursorType, LockTypeEnum LockType)
         {
             Adattatore = new SqliteDataAdapter(Jet.InSqlite((string)Source), ((Connection)ActiveConnection).Sqlite);
+            // The builder hooks itself to the adapter and makes the INSERT and UPDATE that Update runs.
             new SqliteCommandBuilder(Adattatore);
             Tabella = new DataTable();
             Adattatore.Fill(Tabella);
