@@ -9,6 +9,16 @@ Public Class ConversioniTest
         "DataNascita", "DelegatoRagioneSociale", "DelegatoPartitaIVASigla", "DelegatoPartitaIVA", "CodiceUA",
         "SezioneDoganale", "ProgressivoSede"}
 
+    ''' <summary>The Release row as "Major|Minor|Revision".</summary>
+    Private Function VersioneSalvata(Db As String) As Object
+        Return Valore(Db, "SELECT Major || '|' || Minor || '|' || Revision FROM Release")
+    End Function
+
+    ''' <summary>The ANA_CLI_FOR rows as "CODICESTATO CODICEIVA DENOMINAZIONE", sorted and joined by "|".</summary>
+    Private Function RigheAnaCliFor(Db As String) As Object
+        Return Valore(Db, "SELECT GROUP_CONCAT(Riga, '|') FROM (SELECT CODICESTATO || ' ' || CODICEIVA || ' ' || DENOMINAZIONE AS Riga FROM ANA_CLI_FOR ORDER BY 1)")
+    End Function
+
     <Fact>
     Public Sub Avvio_SuUnDatabaseNuovo_CaricaICodiciServizioESalvaLaVersione()
         Dim Db = NuovoDatabase()
@@ -17,7 +27,7 @@ Public Class ConversioniTest
 
         Assert.Equal(728L, Valore(Db, "SELECT COUNT(*) FROM CODICE_SERVIZIO"))
         Assert.Equal("Servizi di supporto alla produzione vegetale", Valore(Db, "SELECT DESCRIZIONE FROM CODICE_SERVIZIO WHERE CODICE = @p0", "01611"))
-        Assert.Equal("001|002|000", Valore(Db, "SELECT Major || '|' || Minor || '|' || Revision FROM Release"))
+        Assert.Equal("001|002|000", VersioneSalvata(Db))
     End Sub
 
     <Fact>
@@ -43,7 +53,7 @@ Public Class ConversioniTest
             Avvia(Db)
 
             Assert.Equal(Versione(3), Valore(Db, "SELECT COUNT(*) FROM CODICE_SERVIZIO"))
-            Assert.Equal("001|002|000", Valore(Db, "SELECT Major || '|' || Minor || '|' || Revision FROM Release"))
+            Assert.Equal("001|002|000", VersioneSalvata(Db))
             File.Delete(Db)
         Next
     End Sub
@@ -87,7 +97,7 @@ Public Class ConversioniTest
             Assert.Equal(Valore(Precedente, "SELECT " & Campo & " FROM Anagrafiche"), Valore(Db, "SELECT " & Campo & " FROM Anagrafiche"))
         Next
         Assert.Equal(1L, Valore(Db, "SELECT COUNT(*) FROM Anagrafiche"))
-        Assert.Equal("DE 123456789 Müller|IT 01234567890 Rossi", Valore(Db, "SELECT GROUP_CONCAT(Riga, '|') FROM (SELECT CODICESTATO || ' ' || CODICEIVA || ' ' || DENOMINAZIONE AS Riga FROM ANA_CLI_FOR ORDER BY 1)"))
+        Assert.Equal("DE 123456789 Müller|IT 01234567890 Rossi", RigheAnaCliFor(Db))
         Assert.Equal("Si", GetSetting("Intrastat2018", "Costanti", "Conversione2017"))
     End Sub
 
@@ -100,7 +110,7 @@ Public Class ConversioniTest
 
         Avvia(Db)
 
-        Assert.Equal("FR O'1 Prima|IT 123 Attuale", Valore(Db, "SELECT GROUP_CONCAT(Riga, '|') FROM (SELECT CODICESTATO || ' ' || CODICEIVA || ' ' || DENOMINAZIONE AS Riga FROM ANA_CLI_FOR ORDER BY 1)"))
+        Assert.Equal("FR O'1 Prima|IT 123 Attuale", RigheAnaCliFor(Db))
     End Sub
 
     <Fact>
