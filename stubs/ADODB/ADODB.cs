@@ -2,6 +2,7 @@
 // Jet), so these classes do the same work on an SQLite file through Mono.Data.Sqlite. Only the
 // members that the program calls are here.
 using System;
+using System.Collections.Generic;
 using System.Data;
 using System.Data.Common;
 using System.Text.RegularExpressions;
@@ -20,6 +21,7 @@ namespace ADODB
         public string ConnectionString { get; set; }
         public CursorLocationEnum CursorLocation { get; set; }
         internal SqliteConnection Sqlite;
+        internal readonly List<Recordset> Aperti = new List<Recordset>();
 
         /// <summary>
         /// Opens the file named by the Data Source of the connection string; its other parts
@@ -33,8 +35,11 @@ namespace ADODB
             Sqlite.Open();
         }
 
+        /// <summary>As in ADO, the recordsets still open on the connection are closed with it.</summary>
         public void Close()
         {
+            foreach (var aperto in Aperti.ToArray())
+                aperto.Close();
             Sqlite.Close();
         }
 
@@ -50,18 +55,22 @@ namespace ADODB
     /// </summary>
     public class Recordset
     {
+        Connection Connessione;
         SqliteDataAdapter Adattatore;
+        SqliteCommandBuilder Costruttore;
         DataTable Tabella;
         int Posizione;
 
         public void Open(object Source, object ActiveConnection, CursorTypeEnum CursorType, LockTypeEnum LockType)
         {
-            Adattatore = new SqliteDataAdapter(Jet.InSqlite((string)Source), ((Connection)ActiveConnection).Sqlite);
+            Connessione = (Connection)ActiveConnection;
+            Adattatore = new SqliteDataAdapter(Jet.InSqlite((string)Source), Connessione.Sqlite);
             // The builder hooks itself to the adapter and makes the INSERT and UPDATE that Update runs.
-            new SqliteCommandBuilder(Adattatore);
+            Costruttore = new SqliteCommandBuilder(Adattatore);
             Tabella = new DataTable();
             Adattatore.Fill(Tabella);
             Posizione = 0;
+            Connessione.Aperti.Add(this);
         }
 
         public bool EOF
@@ -90,9 +99,13 @@ namespace ADODB
             Posizione++;
         }
 
+        /// <summary>Releases the statements that hold the database file open.</summary>
         public void Close()
         {
+            Costruttore.Dispose();
+            Adattatore.SelectCommand.Dispose();
             Adattatore.Dispose();
+            Connessione.Aperti.Remove(this);
             Adattatore = null;
             Tabella = null;
         }
