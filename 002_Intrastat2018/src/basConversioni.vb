@@ -183,82 +183,85 @@ ERR_CONVERSIONI:
                             .CursorLocation = ADODB.CursorLocationEnum.adUseServer
                             .Open()
                         End With
-                        ' Forward-only and read-only, because each source row is read once and
-                        ' never changed.
-                        RecAnag2017.Open("SELECT * FROM Anagrafiche", R2017, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
-                        Do While Not RecAnag2017.EOF
-                            RecAnag.AddNew()
-                            ' Every field is copied by name, and Null values are copied as Null.
-                            ' Both databases must have all of these columns. A column missing from
-                            ' either side raises an error, and that error goes to the handler in
-                            ' Conversioni.
-                            RecAnag.Fields("CodiceAna").Value = RecAnag2017.Fields("CodiceAna").Value
-                            RecAnag.Fields("RagioneSociale").Value = RecAnag2017.Fields("RagioneSociale").Value
-                            RecAnag.Fields("Nome").Value = RecAnag2017.Fields("Nome").Value
-                            RecAnag.Fields("CodiceFiscale").Value = RecAnag2017.Fields("CodiceFiscale").Value
-                            RecAnag.Fields("PartitaIVASigla").Value = RecAnag2017.Fields("PartitaIVASigla").Value
-                            RecAnag.Fields("PartitaIVA").Value = RecAnag2017.Fields("PartitaIVA").Value
-                            RecAnag.Fields("Persona").Value = RecAnag2017.Fields("Persona").Value
-                            RecAnag.Fields("Comune").Value = RecAnag2017.Fields("Comune").Value
-                            RecAnag.Fields("Provincia").Value = RecAnag2017.Fields("Provincia").Value
-                            RecAnag.Fields("Sesso").Value = RecAnag2017.Fields("Sesso").Value
-                            RecAnag.Fields("ComuneNascita").Value = RecAnag2017.Fields("ComuneNascita").Value
-                            RecAnag.Fields("ProvinciaNascita").Value = RecAnag2017.Fields("ProvinciaNascita").Value
-                            RecAnag.Fields("DataNascita").Value = RecAnag2017.Fields("DataNascita").Value
-                            RecAnag.Fields("DelegatoRagioneSociale").Value = RecAnag2017.Fields("DelegatoRagioneSociale").Value
-                            RecAnag.Fields("DelegatoPartitaIVASigla").Value = RecAnag2017.Fields("DelegatoPartitaIVASigla").Value
-                            RecAnag.Fields("DelegatoPartitaIVA").Value = RecAnag2017.Fields("DelegatoPartitaIVA").Value
-                            RecAnag.Fields("CodiceUA").Value = RecAnag2017.Fields("CodiceUA").Value
-                            RecAnag.Fields("SezioneDoganale").Value = RecAnag2017.Fields("SezioneDoganale").Value
-                            RecAnag.Fields("ProgressivoSede").Value = RecAnag2017.Fields("ProgressivoSede").Value
+                        Try
+                            ' Forward-only and read-only, because each source row is read once and
+                            ' never changed.
+                            RecAnag2017.Open("SELECT * FROM Anagrafiche", R2017, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
+                            Do While Not RecAnag2017.EOF
+                                RecAnag.AddNew()
+                                ' Every field is copied by name, and Null values are copied as Null.
+                                ' Both databases must have all of these columns. A column missing from
+                                ' either side raises an error, and that error goes to the handler in
+                                ' Conversioni.
+                                RecAnag.Fields("CodiceAna").Value = RecAnag2017.Fields("CodiceAna").Value
+                                RecAnag.Fields("RagioneSociale").Value = RecAnag2017.Fields("RagioneSociale").Value
+                                RecAnag.Fields("Nome").Value = RecAnag2017.Fields("Nome").Value
+                                RecAnag.Fields("CodiceFiscale").Value = RecAnag2017.Fields("CodiceFiscale").Value
+                                RecAnag.Fields("PartitaIVASigla").Value = RecAnag2017.Fields("PartitaIVASigla").Value
+                                RecAnag.Fields("PartitaIVA").Value = RecAnag2017.Fields("PartitaIVA").Value
+                                RecAnag.Fields("Persona").Value = RecAnag2017.Fields("Persona").Value
+                                RecAnag.Fields("Comune").Value = RecAnag2017.Fields("Comune").Value
+                                RecAnag.Fields("Provincia").Value = RecAnag2017.Fields("Provincia").Value
+                                RecAnag.Fields("Sesso").Value = RecAnag2017.Fields("Sesso").Value
+                                RecAnag.Fields("ComuneNascita").Value = RecAnag2017.Fields("ComuneNascita").Value
+                                RecAnag.Fields("ProvinciaNascita").Value = RecAnag2017.Fields("ProvinciaNascita").Value
+                                RecAnag.Fields("DataNascita").Value = RecAnag2017.Fields("DataNascita").Value
+                                RecAnag.Fields("DelegatoRagioneSociale").Value = RecAnag2017.Fields("DelegatoRagioneSociale").Value
+                                RecAnag.Fields("DelegatoPartitaIVASigla").Value = RecAnag2017.Fields("DelegatoPartitaIVASigla").Value
+                                RecAnag.Fields("DelegatoPartitaIVA").Value = RecAnag2017.Fields("DelegatoPartitaIVA").Value
+                                RecAnag.Fields("CodiceUA").Value = RecAnag2017.Fields("CodiceUA").Value
+                                RecAnag.Fields("SezioneDoganale").Value = RecAnag2017.Fields("SezioneDoganale").Value
+                                RecAnag.Fields("ProgressivoSede").Value = RecAnag2017.Fields("ProgressivoSede").Value
 
-                            ' Each row is saved as soon as it is built. A failure partway through
-                            ' leaves the rows already copied in Base. On the next start
-                            ' Anagrafiche is no longer empty, so the copy is not completed.
-                            RecAnag.Update()
+                                ' Each row is saved as soon as it is built. A failure partway through
+                                ' leaves the rows already copied in Base. On the next start
+                                ' Anagrafiche is no longer empty, so the copy is not completed.
+                                RecAnag.Update()
 
-                            RecAnag2017.MoveNext()
-                        Loop
-                        ' Closed before the same object is opened on ANA_CLI_FOR.
-                        RecAnag2017.Close()
+                                RecAnag2017.MoveNext()
+                            Loop
+                            ' Closed before the same object is opened on ANA_CLI_FOR.
+                            RecAnag2017.Close()
 
-                        ' The client/supplier table is read only when the company copy above ran,
-                        ' that is, only into a database whose Anagrafiche was empty.
-                        RecAnag2017.Open("SELECT * FROM ANA_CLI_FOR", R2017, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
-                        Do While Not RecAnag2017.EOF
-                            ' Each row from the previous year is looked up in the current
-                            ' ANA_CLI_FOR by the pair CODICESTATO and CODICEIVA. A single quote
-                            ' inside a value is doubled so that it stays inside the SQL literal.
-                            ' For example, a code of O'1 becomes 'O''1'. A Null code becomes an
-                            ' empty string in the filter, so it matches only rows that hold '' and
-                            ' never a row holding Null.
-                            RecCliFor.Open("SELECT * FROM ANA_CLI_FOR WHERE CODICESTATO='" & Replace(RecAnag2017.Fields("CODICESTATO").Value.ToString(), "'", "''") & "' AND CODICEIVA='" & Replace(RecAnag2017.Fields("CODICEIVA").Value.ToString(), "'", "''") & "'", Base, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
-                            ' A row is added only when no row with the same state code and VAT
-                            ' code exists yet. This also drops repeated pairs inside the previous
-                            ' year's table, because the first copy has already been inserted when
-                            ' the second is looked up. The exception is a pair with a Null value,
-                            ' which never matches the Null row already inserted, so those rows are
-                            ' added again each time.
-                            If RecCliFor.EOF Then
-                                RecCliFor.AddNew()
-                                RecCliFor.Fields("CODICESTATO").Value = RecAnag2017.Fields("CODICESTATO").Value
-                                RecCliFor.Fields("CODICEIVA").Value = RecAnag2017.Fields("CODICEIVA").Value
-                                ' DENOMINAZIONE is written only for new rows. When the pair
-                                ' already exists, the current name is kept, even if the previous
-                                ' year's table holds a different one.
-                                RecCliFor.Fields("DENOMINAZIONE").Value = RecAnag2017.Fields("DENOMINAZIONE").Value
+                            ' The client/supplier table is read only when the company copy above ran,
+                            ' that is, only into a database whose Anagrafiche was empty.
+                            RecAnag2017.Open("SELECT * FROM ANA_CLI_FOR", R2017, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
+                            Do While Not RecAnag2017.EOF
+                                ' Each row from the previous year is looked up in the current
+                                ' ANA_CLI_FOR by the pair CODICESTATO and CODICEIVA. A single quote
+                                ' inside a value is doubled so that it stays inside the SQL literal.
+                                ' For example, a code of O'1 becomes 'O''1'. A Null code becomes an
+                                ' empty string in the filter, so it matches only rows that hold '' and
+                                ' never a row holding Null.
+                                RecCliFor.Open("SELECT * FROM ANA_CLI_FOR WHERE CODICESTATO='" & Replace(RecAnag2017.Fields("CODICESTATO").Value.ToString(), "'", "''") & "' AND CODICEIVA='" & Replace(RecAnag2017.Fields("CODICEIVA").Value.ToString(), "'", "''") & "'", Base, ADODB.CursorTypeEnum.adOpenDynamic, ADODB.LockTypeEnum.adLockOptimistic)
+                                ' A row is added only when no row with the same state code and VAT
+                                ' code exists yet. This also drops repeated pairs inside the previous
+                                ' year's table, because the first copy has already been inserted when
+                                ' the second is looked up. The exception is a pair with a Null value,
+                                ' which never matches the Null row already inserted, so those rows are
+                                ' added again each time.
+                                If RecCliFor.EOF Then
+                                    RecCliFor.AddNew()
+                                    RecCliFor.Fields("CODICESTATO").Value = RecAnag2017.Fields("CODICESTATO").Value
+                                    RecCliFor.Fields("CODICEIVA").Value = RecAnag2017.Fields("CODICEIVA").Value
+                                    ' DENOMINAZIONE is written only for new rows. When the pair
+                                    ' already exists, the current name is kept, even if the previous
+                                    ' year's table holds a different one.
+                                    RecCliFor.Fields("DENOMINAZIONE").Value = RecAnag2017.Fields("DENOMINAZIONE").Value
 
-                                RecCliFor.Update()
-                            End If
-                            ' Closed on every pass, so that the next pass can open it with a new
-                            ' filter.
-                            RecCliFor.Close()
+                                    RecCliFor.Update()
+                                End If
+                                ' Closed on every pass, so that the next pass can open it with a new
+                                ' filter.
+                                RecCliFor.Close()
 
-                            RecAnag2017.MoveNext()
-                        Loop
-                        ' The connection to the old database is released only on this path. An
-                        ' error earlier in the Sub leaves it open.
-                        R2017.Close()
+                                RecAnag2017.MoveNext()
+                            Loop
+                        Finally
+                            ' The connection to the old database is released on every path, so an
+                            ' error while copying does not leave it open.
+                            R2017.Close()
+                        End Try
                     End If
                 End If
             End If
@@ -2615,14 +2618,15 @@ ERR_ConvertiCodiciServizio:
             ' must be passed in brackets by the caller, for example "[Mia Tabella]", or the open
             ' fails and the table is reported as missing.
             Rs.Open("SELECT TOP 1 * FROM " & NOME & "", Base, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
+            ' Closed as soon as the open succeeds, so no cursor stays open on Base.
+            Rs.Close()
 
         Catch ex As Exception
             ' The exception itself is discarded; only the True/False result reaches the caller.
             VerificaEsistenzaTabella = False
 
         End Try
-        ' The reference is dropped without an explicit Close. The open cursor is released only
-        ' when the object is collected.
+        ' The reference is dropped; an open that succeeded was closed above.
         Rs = Nothing
 
     End Function
