@@ -2611,7 +2611,7 @@ ERR_ConvertiCodiciServizio:
     Public Function VerificaEsistenzaTabella(ByVal NOME As String) As Boolean
         Dim Rs As New ADODB.Recordset
 
-        ' Starts as True, so only an error in the Open changes the result.
+        ' Starts as True, so only an error in the Try below changes the result.
         VerificaEsistenzaTabella = True
         Try
             ' The name goes into the SQL exactly as given. A name with spaces or a reserved word
