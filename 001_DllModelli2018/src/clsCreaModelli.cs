@@ -37,28 +37,28 @@ namespace DllModelli2018
         /// </summary>
         bool ControllaEsistenzaModelli(string Pathm)
         {
-            bool _ControllaEsistenzaModelli = File.Exists(Pathm + @"\AllegatoI.pdf");
-            if (!_ControllaEsistenzaModelli) return _ControllaEsistenzaModelli;
-            _ControllaEsistenzaModelli = File.Exists(Pathm + @"\AllegatoII.pdf");
-            if (!_ControllaEsistenzaModelli) return _ControllaEsistenzaModelli;
-            _ControllaEsistenzaModelli = File.Exists(Pathm + @"\AllegatoIII.pdf");
-            if (!_ControllaEsistenzaModelli) return _ControllaEsistenzaModelli;
+            bool esistono = File.Exists(Pathm + @"\AllegatoI.pdf");
+            if (!esistono) return esistono;
+            esistono = File.Exists(Pathm + @"\AllegatoII.pdf");
+            if (!esistono) return esistono;
+            esistono = File.Exists(Pathm + @"\AllegatoIII.pdf");
+            if (!esistono) return esistono;
             // Two of the ten names carry suffixes unlike the others; the files on disk must match
             // them exactly.
-            _ControllaEsistenzaModelli = File.Exists(Pathm + @"\AllegatoIV-23febb.pdf");
-            if (!_ControllaEsistenzaModelli) return _ControllaEsistenzaModelli;
-            _ControllaEsistenzaModelli = File.Exists(Pathm + @"\AllegatoV_1marzo.pdf");
-            if (!_ControllaEsistenzaModelli) return _ControllaEsistenzaModelli;
-            _ControllaEsistenzaModelli = File.Exists(Pathm + @"\AllegatoVI.pdf");
-            if (!_ControllaEsistenzaModelli) return _ControllaEsistenzaModelli;
-            _ControllaEsistenzaModelli = File.Exists(Pathm + @"\AllegatoVII.pdf");
-            if (!_ControllaEsistenzaModelli) return _ControllaEsistenzaModelli;
-            _ControllaEsistenzaModelli = File.Exists(Pathm + @"\AllegatoVIII.pdf");
-            if (!_ControllaEsistenzaModelli) return _ControllaEsistenzaModelli;
-            _ControllaEsistenzaModelli = File.Exists(Pathm + @"\AllegatoIX.pdf");
-            if (!_ControllaEsistenzaModelli) return _ControllaEsistenzaModelli;
-            _ControllaEsistenzaModelli = File.Exists(Pathm + @"\AllegatoX.pdf");
-            return _ControllaEsistenzaModelli;
+            esistono = File.Exists(Pathm + @"\AllegatoIV-23febb.pdf");
+            if (!esistono) return esistono;
+            esistono = File.Exists(Pathm + @"\AllegatoV_1marzo.pdf");
+            if (!esistono) return esistono;
+            esistono = File.Exists(Pathm + @"\AllegatoVI.pdf");
+            if (!esistono) return esistono;
+            esistono = File.Exists(Pathm + @"\AllegatoVII.pdf");
+            if (!esistono) return esistono;
+            esistono = File.Exists(Pathm + @"\AllegatoVIII.pdf");
+            if (!esistono) return esistono;
+            esistono = File.Exists(Pathm + @"\AllegatoIX.pdf");
+            if (!esistono) return esistono;
+            esistono = File.Exists(Pathm + @"\AllegatoX.pdf");
+            return esistono;
         }
     }
 }
