@@ -2617,7 +2617,7 @@ ERR_ConvertiCodiciServizio:
             ' The name goes into the SQL exactly as given. A name with spaces or a reserved word
             ' must be passed in brackets by the caller, for example "[Mia Tabella]", or the open
             ' fails and the table is reported as missing.
-            Rs.Open("SELECT TOP 1 * FROM " & NOME & "", Base, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
+            Rs.Open("SELECT TOP 1 * FROM " & NOME, Base, ADODB.CursorTypeEnum.adOpenForwardOnly, ADODB.LockTypeEnum.adLockReadOnly)
             ' Closed as soon as the open succeeds, so no cursor stays open on Base.
             Rs.Close()
 
