@@ -31,7 +31,7 @@ Public Class ConversioniTest
     End Sub
 
     <Fact>
-    Public Sub Release_ResterUnaSolaRigaDopoDueAvvii()
+    Public Sub Release_RestaUnaSolaRigaDopoDueAvvii()
         Dim Db = NuovoDatabase()
 
         Avvia(Db)
